@@ -72,7 +72,7 @@ Public Class Form1
         ' CreateText overwrites an existing file of the same name.
         Dim sw As StreamWriter = File.CreateText(strFileName)
         sw.WriteLine(readInsApp(blIncludeHiddenKeys))
-        MsgBox(My.Resources.strExportCompleted, MsgBoxStyle.Information, Form.ActiveForm.Text)
+        MsgBox(My.Resources.strExportCompleted, MsgBoxStyle.Information, Me.Text)
 
         sw.Close()
         sw = Nothing
@@ -157,7 +157,7 @@ Public Class Form1
     ''' Выполняет экспорт списка программ в текстовый файл.
     ''' </summary>
     Private Sub ExportToFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToFileToolStripMenuItem.Click
-        exportToFile()
+        If Form2.ShowDialog() = DialogResult.OK Then exportToFile(Form2.chkHiddenKeys.Checked)
     End Sub
 
     Private Sub tsBtnEnum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBtnEnum.Click

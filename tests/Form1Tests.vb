@@ -21,4 +21,17 @@ Public Class Form1Tests
         Assert.Equal({"Alpha", "Beta", "Hidden: kb1"}, pList.Items.Cast(Of String)())
     End Sub
 
+    <Fact>
+    Public Sub ExportTextCountsEveryKeyAndListsHiddenKeysOnlyWhenAsked()
+        Dim form As New syleBex.Form1()
+        ' The registry's order of subkeys is not fixed here, so the lines after the header are sorted.
+        Assert.Equal({"Keys: 3", "", "Alpha", "Beta"}, SortedLines(form.readInsApp(False)))
+        Assert.Equal({"Keys: 3", "", "Alpha", "Beta", "Hidden: kb1"}, SortedLines(form.readInsApp(True)))
+    End Sub
+
+    Private Shared Function SortedLines(ByVal text As String) As String()
+        Dim lines() As String = text.Split({vbCrLf}, StringSplitOptions.None)
+        Return lines.Take(1).Concat(lines.Skip(1).OrderBy(Function(l) l, StringComparer.Ordinal)).ToArray()
+    End Function
+
 End Class
