@@ -37,6 +37,7 @@ Public Class Form1
             rkId = rkId.OpenSubKey(strFullKeyName)
             ' GetValue returns Nothing when the entry has no DisplayName value.
             Dim strDisplayName As String = rkId.GetValue("DisplayName")
+            rkId.Close()
 
             ' Если разделы не имеют DisplayName, то это скрытые ключи!
             If strDisplayName = Nothing Then
@@ -101,6 +102,7 @@ Public Class Form1
             rkId = rkId.OpenSubKey(strFullKeyName)
             Dim strAllRegValue As String = ""
             strAllRegValue = rkId.GetValue("DisplayName")
+            rkId.Close()
 
             ' An empty DisplayName also counts as missing here, because "" equals Nothing.
             If strAllRegValue = Nothing And includeHiddenKeys = True Then
