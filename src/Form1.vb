@@ -68,8 +68,8 @@ Public Class Form1
         If dlgSave.FileName = Nothing Then Exit Function
 
         Dim strFileName As String = dlgSave.FileName
-        ' Reset clears the stored file name, so a later cancel is not taken as the previous file.
-        dlgSave.Reset()
+        ' Clearing the stored file name means a later cancel is not taken as the previous file.
+        dlgSave.FileName = ""
         ' CreateText overwrites an existing file of the same name.
         Dim sw As StreamWriter = File.CreateText(strFileName)
         sw.WriteLine(readInsApp(blIncludeHiddenKeys))
