@@ -72,10 +72,13 @@ Public Class Form1
         dlgSave.FileName = ""
         ' CreateText overwrites an existing file of the same name.
         Dim sw As StreamWriter = File.CreateText(strFileName)
-        sw.WriteLine(readInsApp(blIncludeHiddenKeys))
+        Try
+            sw.WriteLine(readInsApp(blIncludeHiddenKeys))
+        Finally
+            sw.Close()
+        End Try
         MsgBox(My.Resources.strExportCompleted, MsgBoxStyle.Information, Me.Text)
 
-        sw.Close()
         sw = Nothing
         exportToFile = True
     End Function

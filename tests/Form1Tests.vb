@@ -41,6 +41,17 @@ Public Class Form1Tests
         Assert.Equal(form.readInsApp(True) & Environment.NewLine, File.ReadAllText(Path.Combine(folder, "second.txt")))
     End Sub
 
+    <Fact>
+    Public Sub ExportThatFailsReadingTheRegistryLeavesTheFileClosed()
+        Registry.LocalMachine.DeleteSubKeyTree(Uninstall)
+        Dim form As New syleBex.Form1()
+        Dim fileName As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".txt")
+        Using AnswerDialogs(fileName)
+            Assert.Throws(Of NullReferenceException)(Function() form.exportToFile())
+        End Using
+        File.WriteAllText(fileName, "")
+    End Sub
+
     ''' <summary>
     ''' Answers the export's modal dialogs from a timer on the test's thread: each save dialog gets
     ''' the next of the given paths, and the completed message is closed.
