@@ -169,7 +169,7 @@ Public Class Form1
         lbKeys.Text = enumeratePrograms()
     End Sub
 
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBtnExport.ButtonClick
+    Private Sub tsBtnExport_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBtnExport.ButtonClick
         exportToFile()
     End Sub
 
