@@ -12,7 +12,7 @@ Partial Class Form2
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents group_1 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpOptions As System.Windows.Forms.GroupBox
     Friend WithEvents chkHiddenKeys As System.Windows.Forms.CheckBox
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
@@ -26,23 +26,23 @@ Partial Class Form2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
-        Me.group_1 = New System.Windows.Forms.GroupBox
+        Me.grpOptions = New System.Windows.Forms.GroupBox
         Me.chkHiddenKeys = New System.Windows.Forms.CheckBox
         Me.btnOK = New System.Windows.Forms.Button
         Me.btnCancel = New System.Windows.Forms.Button
-        Me.group_1.SuspendLayout()
+        Me.grpOptions.SuspendLayout()
         Me.SuspendLayout()
         '
-        'group_1
+        'grpOptions
         '
-        Me.group_1.AccessibleDescription = Nothing
-        Me.group_1.AccessibleName = Nothing
-        resources.ApplyResources(Me.group_1, "group_1")
-        Me.group_1.BackgroundImage = Nothing
-        Me.group_1.Controls.Add(Me.chkHiddenKeys)
-        Me.group_1.Font = Nothing
-        Me.group_1.Name = "group_1"
-        Me.group_1.TabStop = False
+        Me.grpOptions.AccessibleDescription = Nothing
+        Me.grpOptions.AccessibleName = Nothing
+        resources.ApplyResources(Me.grpOptions, "grpOptions")
+        Me.grpOptions.BackgroundImage = Nothing
+        Me.grpOptions.Controls.Add(Me.chkHiddenKeys)
+        Me.grpOptions.Font = Nothing
+        Me.grpOptions.Name = "grpOptions"
+        Me.grpOptions.TabStop = False
         '
         'chkHiddenKeys
         '
@@ -83,14 +83,14 @@ Partial Class Form2
         Me.CancelButton = Me.btnCancel
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOK)
-        Me.Controls.Add(Me.group_1)
+        Me.Controls.Add(Me.grpOptions)
         Me.Font = Nothing
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form2"
         Me.ShowInTaskbar = False
-        Me.group_1.ResumeLayout(False)
+        Me.grpOptions.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
