@@ -25,16 +25,14 @@ Public Class Form1
         ' Очищаем список
         pList.Items.Clear()
 
-        Dim lRegKey As RegistryKey = Registry.LocalMachine
         Dim strSubkey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
-        lRegKey = lRegKey.OpenSubKey(strSubkey)
+        Dim lRegKey As RegistryKey = Registry.LocalMachine.OpenSubKey(strSubkey)
 
         Dim strAppKeys() As String = lRegKey.GetSubKeyNames()
         Dim intCounter As Integer
         For intCounter = 0 To strAppKeys.Length - 1
             Dim strFullKeyName As String = strSubkey & "\" & strAppKeys(intCounter)
-            Dim rkId As RegistryKey = Registry.LocalMachine
-            rkId = rkId.OpenSubKey(strFullKeyName)
+            Dim rkId As RegistryKey = Registry.LocalMachine.OpenSubKey(strFullKeyName)
             ' GetValue returns Nothing when the entry has no DisplayName value.
             Dim strDisplayName As String = rkId.GetValue("DisplayName")
             rkId.Close()
@@ -89,22 +87,18 @@ Public Class Form1
     ''' <param name="includeHiddenKeys">Учитывать скрытые ключи (ключи, у которых не задано поле DisplayName)</param>
     ''' <returns>Список ключей реестра в формате, предназначенном для сохранения в файле.</returns>
     Public Function readInsApp(ByVal includeHiddenKeys As Boolean) As String
-        Dim lRegKey As RegistryKey = Registry.LocalMachine
         Dim strSubkey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
-        lRegKey = lRegKey.OpenSubKey(strSubkey)
+        Dim lRegKey As RegistryKey = Registry.LocalMachine.OpenSubKey(strSubkey)
         Dim intCounter As Integer
 
         Dim strAppKeys() As String = lRegKey.GetSubKeyNames()
-        Dim total As Integer = strAppKeys.Length
         ' The header counts all subkeys, even when hidden ones are left out. Example: 120 subkeys,
         ' 15 of them hidden, without hidden keys gives "120" followed by 105 names.
-        Dim strApps As String = My.Resources.strKeys & total.ToString & vbCrLf
+        Dim strApps As String = My.Resources.strKeys & strAppKeys.Length.ToString & vbCrLf
         For intCounter = 0 To strAppKeys.Length - 1
             Dim strFullKeyName As String = strSubkey & "\" & strAppKeys(intCounter)
-            Dim rkId As RegistryKey = Registry.LocalMachine
-            rkId = rkId.OpenSubKey(strFullKeyName)
-            Dim strAllRegValue As String = ""
-            strAllRegValue = rkId.GetValue("DisplayName")
+            Dim rkId As RegistryKey = Registry.LocalMachine.OpenSubKey(strFullKeyName)
+            Dim strAllRegValue As String = rkId.GetValue("DisplayName")
             rkId.Close()
 
             ' An empty DisplayName also counts as missing here, because "" equals Nothing.
